@@ -165,7 +165,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim bnambra As Integer
+        Dim choice As Integer
         Dim numero As Integer
         Dim Mega As Integer
         Dim cantidad As Integer
@@ -200,13 +200,13 @@ Public Class Form1
                 Randomize()
                 ' Int(7 * Rnd()) yields 0 to 6, one index for each of the seven ListBox1 items. If
                 ' items are added or removed, change the 7.
-                bnambra = Int(7 * Rnd())
+                choice = Int(7 * Rnd())
                 Label4.Text = "You must do the following action:"
-                Label5.Text = ListBox1.Items(bnambra)
+                Label5.Text = ListBox1.Items(choice)
 
                 'Recipe
                 Randomize()
-                bnambra = Int((3 - 1 + 1) * Rnd() + 1)
+                choice = Int((3 - 1 + 1) * Rnd() + 1)
 
                 'lottery
                 Select Case ToolStripDropDownButton1.Text
