@@ -198,9 +198,8 @@ Public Class Form1
 
                 FileClose(1)
                 Randomize()
-                ' Int(7 * Rnd()) yields 0 to 6, one index for each of the seven ListBox1 items. If
-                ' items are added or removed, change the 7.
-                choice = Int(7 * Rnd())
+                ' Yields 0 to ListBox1.Items.Count - 1, one index for each ListBox1 item.
+                choice = Int(ListBox1.Items.Count * Rnd())
                 Label4.Text = "You must do the following action:"
                 Label5.Text = ListBox1.Items(choice)
 
